@@ -69,6 +69,16 @@ Public Class ReadTests
     End Function
 
     <Fact>
+    Public Sub AClientFromConfigurationTakesTheEndpointOfTheContract()
+        ' Not closed: under Mono, closing a client that never opened connects to its address first.
+        Assert.Equal("net.tcp://localhost:8733/Read", New ReadClient().Endpoint.Address.Uri.ToString())
+        Assert.Equal("net.tcp://localhost:8733/Read", New ReadClient("ReadService").Endpoint.Address.Uri.ToString())
+        Using client As New ReadClient("ReadService", Service.Address)
+            Assert.Equal({1, 2}, Numbers(client.ReadSites(Nothing, Nothing), Function(r) r.id))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ReadSitesNarrowsByIdAndDeleted()
         Using client = Service.Client()
             Assert.Equal({1, 2}, Numbers(client.ReadSites(Nothing, Nothing), Function(r) r.id))

@@ -11,7 +11,7 @@ Public NotInheritable Class StandIn
     Public Sub New()
         Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
         probe.Start()
-        Address = String.Format("net.tcp://localhost:{0}/Read", DirectCast(probe.LocalEndpoint, IPEndPoint).Port)
+        Address = String.Format("net.tcp://{0}/Read", probe.LocalEndpoint)
         probe.Stop()
         Host = ReadService.Service.Host(ReadTests.Records())
         Host.AddServiceEndpoint(GetType(Read), New NetTcpBinding(SecurityMode.None), Address)

@@ -8,6 +8,10 @@ Module Program
     Sub Main(args As String())
         Dim path = If(args.Length > 0, args(0), IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data.xml"))
         Using host = Service.Host(Store.Load(path))
+            ' Mono listens on every interface for "localhost": keep such an endpoint on the loopback address.
+            For Each endpoint In host.Description.Endpoints.Where(Function(e) e.ListenUri.IsLoopback)
+                endpoint.ListenUri = New UriBuilder(endpoint.ListenUri) With {.Host = Net.IPAddress.Loopback.ToString()}.Uri
+            Next
             host.Open()
             For Each endpoint In host.Description.Endpoints
                 Console.WriteLine("Read service stand-in at {0}", endpoint.Address)
