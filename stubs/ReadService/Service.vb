@@ -165,15 +165,16 @@ Public Class Service
     Public Function ReadStatistics() As ReadStatisticsResult() Implements Read.ReadStatistics
         Dim r As New ReadStatisticsResult()
         Dim stamps As New List(Of Stamp)
-        Count(stamps, Rows(Store.Sites).Select(Function(x) New Stamp(x.created, x.createdBy, x.updated, x.updatedBy)), r.Sites, r.SitesNewToday, r.SitesNew30, r.SitesUpdatedToday, r.SitesUpdated30)
-        Count(stamps, Rows(Store.Organizations).Select(Function(x) New Stamp(x.created, x.createdBy, x.updated, x.updatedBy)), r.Organizations, r.OrganizationsNewToday, r.OrganizationsNew30, r.OrganizationsUpdatedToday, r.OrganizationsUpdated30)
-        Count(stamps, Rows(Store.Dialogs).Select(Function(x) New Stamp(x.Created, x.CreatedBy, x.Updated, x.UpdatedBy)), r.Dialogs, r.DialogsNewToday, r.DialogsNew30, r.DialogsUpdatedToday, r.DialogsUpdated30)
-        Count(stamps, Rows(Store.Individuals).Select(Function(x) New Stamp(x.Created, x.CreatedBy, x.Updated, x.UpdatedBy)), r.Individuals, r.IndividualsNewToday, r.IndividualsNew30, r.IndividualsUpdatedToday, r.IndividualsUpdated30)
-        Count(stamps, Rows(Store.Projects).Select(Function(x) New Stamp(x.Created, x.CreatedBy, x.Updated, x.UpdatedBy)), r.Projects, r.ProjectsNewToday, r.ProjectsNew30, r.ProjectsUpdatedToday, r.ProjectsUpdated30)
-        Count(stamps, Rows(Store.Metrics).Select(Function(x) New Stamp(x.Created, x.CreatedBy, x.Updated, x.UpdatedBy)), r.Metrics, r.MetricsNewToday, r.MetricsNew30, r.MetricsUpdatedToday, r.MetricsUpdated30)
-        Count(stamps, Rows(Store.Tasks).Select(Function(x) New Stamp(x.Created, x.CreatedBy, x.Updated, x.UpdatedBy)), r.Tasks, r.TasksNewToday, r.TasksNew30, r.TasksUpdatedToday, r.TasksUpdated30)
-        r.UsersToday = UsersSince(stamps, Date.Today)
-        r.Users30 = UsersSince(stamps, Date.Now.AddDays(-30))
+        Dim today = Date.Today, month = Date.Now.AddDays(-30)
+        Count(stamps, Rows(Store.Sites).Select(Function(x) New Stamp(x.created, x.createdBy, x.updated, x.updatedBy)), today, month, r.Sites, r.SitesNewToday, r.SitesNew30, r.SitesUpdatedToday, r.SitesUpdated30)
+        Count(stamps, Rows(Store.Organizations).Select(Function(x) New Stamp(x.created, x.createdBy, x.updated, x.updatedBy)), today, month, r.Organizations, r.OrganizationsNewToday, r.OrganizationsNew30, r.OrganizationsUpdatedToday, r.OrganizationsUpdated30)
+        Count(stamps, Rows(Store.Dialogs).Select(Function(x) New Stamp(x.Created, x.CreatedBy, x.Updated, x.UpdatedBy)), today, month, r.Dialogs, r.DialogsNewToday, r.DialogsNew30, r.DialogsUpdatedToday, r.DialogsUpdated30)
+        Count(stamps, Rows(Store.Individuals).Select(Function(x) New Stamp(x.Created, x.CreatedBy, x.Updated, x.UpdatedBy)), today, month, r.Individuals, r.IndividualsNewToday, r.IndividualsNew30, r.IndividualsUpdatedToday, r.IndividualsUpdated30)
+        Count(stamps, Rows(Store.Projects).Select(Function(x) New Stamp(x.Created, x.CreatedBy, x.Updated, x.UpdatedBy)), today, month, r.Projects, r.ProjectsNewToday, r.ProjectsNew30, r.ProjectsUpdatedToday, r.ProjectsUpdated30)
+        Count(stamps, Rows(Store.Metrics).Select(Function(x) New Stamp(x.Created, x.CreatedBy, x.Updated, x.UpdatedBy)), today, month, r.Metrics, r.MetricsNewToday, r.MetricsNew30, r.MetricsUpdatedToday, r.MetricsUpdated30)
+        Count(stamps, Rows(Store.Tasks).Select(Function(x) New Stamp(x.Created, x.CreatedBy, x.Updated, x.UpdatedBy)), today, month, r.Tasks, r.TasksNewToday, r.TasksNew30, r.TasksUpdatedToday, r.TasksUpdated30)
+        r.UsersToday = UsersSince(stamps, today)
+        r.Users30 = UsersSince(stamps, month)
         Return {r}
     End Function
 
@@ -185,10 +186,9 @@ Public Class Service
         End Sub
     End Structure
 
-    Private Shared Sub Count(all As List(Of Stamp), kind As IEnumerable(Of Stamp), ByRef total As Integer?, ByRef newToday As Integer?, ByRef new30 As Integer?, ByRef updatedToday As Integer?, ByRef updated30 As Integer?)
+    Private Shared Sub Count(all As List(Of Stamp), kind As IEnumerable(Of Stamp), today As Date, month As Date, ByRef total As Integer?, ByRef newToday As Integer?, ByRef new30 As Integer?, ByRef updatedToday As Integer?, ByRef updated30 As Integer?)
         Dim stamps = kind.ToArray()
         all.AddRange(stamps)
-        Dim today = Date.Today, month = Date.Now.AddDays(-30)
         total = stamps.Length
         newToday = stamps.Count(Function(x) Since(x.Created, today))
         new30 = stamps.Count(Function(x) Since(x.Created, month))
